@@ -1,0 +1,4 @@
+Partial Class CarAdd
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class GoodsAdd
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StatusBar As System.Windows.Forms.StatusStrip
+    Friend WithEvents CurrentMessage As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CurrentNameStr As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CurrentPotence As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents CurrentTime As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents 系统管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 注销用户ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 退出系统ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TreeView1 As System.Windows.Forms.TreeView
+    Friend WithEvents 查找信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 综合信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 货源信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 车源信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 物流公司ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 发布信息ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 发布货源ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 发布车源ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents 信息管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 已发车源管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 已发货源管理ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 我的收藏ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 我收藏车源ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 我收藏的货源ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 常用工具ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 计算器ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 计事本ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 电子地图ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 天气查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 手机号查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 违章积分查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 城市线路查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 高速公路查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 路况信息查询ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 系统帮助ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 联系客服ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents 关于软件ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+End Class
