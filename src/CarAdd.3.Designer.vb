@@ -1,4 +1,0 @@
-Partial Class CarAdd
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,0 +1,6 @@
+CREATE TABLE Fav (
+    ID VARCHAR(50),
+    NameStr VARCHAR(255),
+    CreatedDate DATETIME,
+    DType INTEGER
+);

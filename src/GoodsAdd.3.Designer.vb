@@ -1,4 +1,0 @@
-Partial Class GoodsAdd
-    Inherits System.Windows.Forms.Form
-
-End Class

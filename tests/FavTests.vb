@@ -1,0 +1,29 @@
+Public Class FavTests
+
+    <Fact>
+    Public Sub AddFavAnsweredYesStoresRowAndMenuItem()
+        NewAppFolder()
+        Dim Before As Integer = LORNETOR.My.MyProject.Forms.Main.我收藏的物流公司ToolStripMenuItem.DropDownItems.Count
+        Dim Text As String = AnswerBox(DialogResult.Yes, Sub() WinSoft.AddFav("a1b2c3d4", "顺达物流", 7))
+        Assert.Equal("请问您是否要收藏", Text)
+        Dim Rows As DataTable = BaseModule.SQLTable("SELECT ID, NameStr, CreatedDate, DType FROM Fav")
+        Assert.Equal(1, Rows.Rows.Count)
+        Assert.Equal("a1b2c3d4", Rows.Rows(0)("ID"))
+        Assert.Equal("顺达物流", Rows.Rows(0)("NameStr"))
+        Assert.Equal(7, CInt(Rows.Rows(0)("DType")))
+        Assert.Equal(Today, CDate(Rows.Rows(0)("CreatedDate")).Date)
+        Dim Items As ToolStripItemCollection = LORNETOR.My.MyProject.Forms.Main.我收藏的物流公司ToolStripMenuItem.DropDownItems
+        Assert.Equal(Before + 1, Items.Count)
+        Assert.Equal("顺达物流", Items(Items.Count - 1).Text)
+    End Sub
+
+    <Fact>
+    Public Sub AddFavAnsweredNoStoresNothing()
+        NewAppFolder()
+        Dim Before As Integer = LORNETOR.My.MyProject.Forms.Main.我收藏车源ToolStripMenuItem.DropDownItems.Count
+        AnswerBox(DialogResult.No, Sub() WinSoft.AddFav("x", "y", 1))
+        Assert.Equal(0, BaseModule.SQLTable("SELECT * FROM Fav").Rows.Count)
+        Assert.Equal(Before, LORNETOR.My.MyProject.Forms.Main.我收藏车源ToolStripMenuItem.DropDownItems.Count)
+    End Sub
+
+End Class
