@@ -232,6 +232,22 @@ Public Module WinSoft
         End With
     End Sub
 
+    ''' <summary>
+    ''' Lists the sub-cities of the city chosen in CityBox in SubCityBox, after a placeholder.
+    ''' </summary>
+    Public Sub SubCityFill(ByVal CityBox As ComboBox, ByVal SubCityBox As ComboBox)
+        SubCityBox.Items.Clear()
+        SubCityBox.Items.Add("请选择区县")
+        ' Index 0 is the city box's placeholder, which has no sub-cities.
+        If CityBox.SelectedIndex > 0 Then
+            Dim ss() As DataRow = City.Select("NameStr='" & CityBox.Text.Replace("'", "''") & "'")
+            For Each Row As DataRow In SubCity.Select("CityID='" & ss(0).Item("id") & "'")
+                SubCityBox.Items.Add(Row.Item("NameStr"))
+            Next
+        End If
+        SubCityBox.SelectedIndex = 0
+    End Sub
+
     Public Sub COMMPrint(ByVal ProtNum As String, ByVal PrintStrmie As Object, Optional ByVal BaudRate As Integer = 9600)
         Try
             ' Lets pending UI messages run before the port call, which can block the thread.
