@@ -8,9 +8,12 @@ for p in src/LORNETOR.vbproj stubs/Server/Server.vbproj stubs/Tools/Tools.vbproj
 done
 out=src/bin/Debug/net48
 [ -f $out/data.mdb ] || sqlite3 $out/data.mdb < src/Fav.sql
-export MONO_IOMAP=all LANG=zh_CN.UTF-8 PATH="$PWD/stubs/Tools/bin/Debug/net48:$PATH"
+export MONO_IOMAP=all LANG=zh_CN.UTF-8
 mono stubs/Server/bin/Debug/net48/Server.exe 8080 &
 server=$!
 trap 'kill $server' EXIT
 sleep 1
-mono $out/LORNETOR.exe
+# Mono starts a program's calc.exe and notepad.exe (the stand-ins) from the working folder.
+root=$PWD
+cd stubs/Tools/bin/Debug/net48
+mono "$root/$out/LORNETOR.exe"
