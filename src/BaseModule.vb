@@ -38,7 +38,7 @@ Public Module BaseModule
             Case 1
                 Return Microsoft.VisualBasic.Right(System.Guid.NewGuid.ToString(), 32)
             Case 2
-                Return Hex(Now.Ticks & CStr(CInt(Rnd() * &HFFFF%)))
+                Return Hex(Now.Ticks) & Hex(CInt(Rnd() * &HFFFF%))
             Case Else
                 Return Microsoft.VisualBasic.Right(System.Guid.NewGuid.ToString(), 8)
         End Select
@@ -272,7 +272,7 @@ Public Module BaseModule
                         mystr = mystr & "万"
                     End If
                 Else
-                    If (Microsoft.VisualBasic.Right(mystr, 1) <> "零" And (Microsoft.VisualBasic.Right(mychang, lenght) > 0)) Then
+                    If (Microsoft.VisualBasic.Right(mystr, 1) <> "零" And (Microsoft.VisualBasic.Right(numAsstr, lenght) > 0)) Then
                         mystr = mystr & "零"
                     End If
                 End If
@@ -340,7 +340,7 @@ Public Module BaseModule
                     Exit Function
                 Else
                     '半岛使用于判断，当身份证在香港填报就得将限制条件改的更少，我们使用年龄在140岁之内 
-                    Dim nDate As Integer = date1.Year - date1.Year
+                    Dim nDate As Integer = date1.Year - DateTime.Now.Year
                     If nDate < -140 Then
                         checkID = "身份证号码输入错误"
                         Exit Function
@@ -515,7 +515,12 @@ Public Module BaseModule
     ''' <remarks></remarks>
     Public Function GetImgSrc(ByVal Str As String) As String()
         Dim regObj As Regex = New Regex("<img [^>]*?\bsrc=(['""]?)([^'""\x20]+)\1 [^>]*?>")
-        Return regObj.GetGroupNames
+        Dim Matches As MatchCollection = regObj.Matches(Str)
+        Dim Srcs(Matches.Count - 1) As String
+        For i As Integer = 0 To Matches.Count - 1
+            Srcs(i) = Matches(i).Groups(2).Value
+        Next
+        Return Srcs
     End Function
 
     ''' <summary>
@@ -746,7 +751,7 @@ Public Class RCR
         Dim bytes() As Byte = New Byte(1) {}
         bytes(0) = bthicrc
         bytes(1) = btlocrc
-        Dim rt As String = bytes.ToString
+        Dim rt As String = bytes(0).ToString("X2") & bytes(1).ToString("X2")
         calcrc16fast = rt
     End Function
 
