@@ -96,4 +96,16 @@ Public Class MainTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub HelpAndQueryMenusShowTheirText()
+        NewAppFolderFor(FreePort())
+        Using Form As New Main
+            Answering(New Object() {""}, Sub() Form.Show())
+            Assert.Equal("客服热线：400-000-0000（工作日 9:00-18:00）", AnswerBox(DialogResult.OK, Sub() Form.联系客服ToolStripMenuItem.PerformClick()))
+            Assert.StartsWith("LORNETOR ", AnswerBox(DialogResult.OK, Sub() Form.关于软件ToolStripMenuItem.PerformClick()))
+            ' Under Mono a page can't be handed to a browser: the failure is shown, not thrown.
+            Assert.NotEmpty(AnswerBox(DialogResult.OK, Sub() Form.天气查询ToolStripMenuItem.PerformClick()))
+        End Using
+    End Sub
+
 End Class
