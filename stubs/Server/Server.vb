@@ -104,7 +104,7 @@ Module Server
                 ' Paged as BaseModule.SQLTable pages: 0 and 0 give all.
                 Dim MyPage As Integer = CInt(P("MyPage")), PageSize As Integer = CInt(P("PageSize"))
                 If Not (MyPage = 0 And PageSize = 0) Then
-                    Rows = Rows.GetRange(Math.Min((MyPage - 1) * PageSize, Rows.Count), Math.Max(Math.Min(PageSize, Rows.Count - (MyPage - 1) * PageSize), 0))
+                    Rows = Rows.Skip((MyPage - 1) * PageSize).Take(PageSize).ToList
                 End If
                 Return ListXml(Rows)
         End Select
