@@ -10,8 +10,8 @@ Public Class DeviceTests
         Dim Dir As String = Path.Combine(Path.GetTempPath, "lpt-" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(Dir)
         WinSoft.COMMPrint(Dir & "/LPT1", "第一行")
-        WinSoft.COMMPrint(Dir & "/LPT1", "PAGE 1")
-        Assert.Equal("PAGE 1", File.ReadAllText(Dir & "/LPT1"))
+        WinSoft.COMMPrint(Dir & "/LPT1", "收货单 No.8")
+        Assert.Equal(System.Text.Encoding.GetEncoding(936).GetBytes("收货单 No.8"), File.ReadAllBytes(Dir & "/LPT1"))
     End Sub
 
     <Fact>

@@ -4,7 +4,7 @@ Namespace Global.Scripting
 
     Public Class FileSystemObject
         Public Function CreateTextFile(ByVal FileName As String, Optional ByVal Overwrite As Boolean = True) As TextStream
-            Return New TextStream(New System.IO.StreamWriter(FileName, Not Overwrite, System.Text.Encoding.Default))
+            Return New TextStream(New System.IO.StreamWriter(FileName, Not Overwrite, System.Text.Encoding.GetEncoding(System.Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage)))
         End Function
     End Class
 
