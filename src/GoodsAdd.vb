@@ -84,37 +84,12 @@ Partial Public Class GoodsAdd
         Dim ws As New Jaltabex.WebService
         Try
             ws.Url = WinSoft.Url & "Soft/WebService.asmx"
-            Dim ss() As DataRow
-            Dim scityid As String = ""
-            Dim scitysubid As String = ""
-            Dim ecityid As String = ""
-            Dim ecitysubid As String = ""
-            Dim typeid As String = ""
-            Dim packid As String = ""
-            ss = WinSoft.City.Select("NameStr='" & ComboBox1.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                scityid = ss(0).Item("id")
-            End If
-            ss = WinSoft.SubCity.Select("NameStr='" & ComboBox2.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                scitysubid = ss(0).Item("id")
-            End If
-            ss = WinSoft.City.Select("NameStr='" & ComboBox3.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                ecityid = ss(0).Item("id")
-            End If
-            ss = WinSoft.SubCity.Select("NameStr='" & ComboBox4.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                ecitysubid = ss(0).Item("id")
-            End If
-            ss = WinSoft.GoodsType.Select("NameStr='" & ComboBox6.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                typeid = ss(0).Item("id")
-            End If
-            ss = WinSoft.GoodsPack.Select("NameStr='" & ComboBox5.Text.Replace("'", "''") & "'")
-            If ss.Length > 0 Then
-                packid = ss(0).Item("id")
-            End If
+            Dim scityid As String = WinSoft.NameId(WinSoft.City, ComboBox1.Text)
+            Dim scitysubid As String = WinSoft.NameId(WinSoft.SubCity, ComboBox2.Text)
+            Dim ecityid As String = WinSoft.NameId(WinSoft.City, ComboBox3.Text)
+            Dim ecitysubid As String = WinSoft.NameId(WinSoft.SubCity, ComboBox4.Text)
+            Dim typeid As String = WinSoft.NameId(WinSoft.GoodsType, ComboBox6.Text)
+            Dim packid As String = WinSoft.NameId(WinSoft.GoodsPack, ComboBox5.Text)
             ' The captions of the ticked 注意事项 boxes.
             Dim notes As String = ""
             For Each box As CheckBox In New CheckBox() {CheckBox1, CheckBox2, CheckBox3, CheckBox4}

@@ -233,6 +233,18 @@ Public Module WinSoft
     End Sub
 
     ''' <summary>
+    ''' The id of Table's row named NameStr, or "" when no row matches, such as for a placeholder entry.
+    ''' </summary>
+    Public Function NameId(ByVal Table As DataTable, ByVal NameStr As String) As String
+        ' Single quotes are doubled so a name containing one still forms a valid Select filter.
+        Dim ss() As DataRow = Table.Select("NameStr='" & NameStr.Replace("'", "''") & "'")
+        If ss.Length > 0 Then
+            Return ss(0).Item("id")
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
     ''' Lists the sub-cities of the city chosen in CityBox in SubCityBox, after a placeholder.
     ''' </summary>
     Public Sub SubCityFill(ByVal CityBox As ComboBox, ByVal SubCityBox As ComboBox)
@@ -240,8 +252,7 @@ Public Module WinSoft
         SubCityBox.Items.Add("请选择区县")
         ' Index 0 is the city box's placeholder, which has no sub-cities.
         If CityBox.SelectedIndex > 0 Then
-            Dim ss() As DataRow = City.Select("NameStr='" & CityBox.Text.Replace("'", "''") & "'")
-            For Each Row As DataRow In SubCity.Select("CityID='" & ss(0).Item("id") & "'")
+            For Each Row As DataRow In SubCity.Select("CityID='" & NameId(City, CityBox.Text) & "'")
                 SubCityBox.Items.Add(Row.Item("NameStr"))
             Next
         End If
