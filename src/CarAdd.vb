@@ -20,12 +20,36 @@ Partial Public Class CarAdd
             ' The 0-based index becomes a 1-based code, stored as a string through implicit
             ' conversion. Index 2 is sent as "3".
             Dim carbq As String = ComboBox6.SelectedIndex + 1
-            ' If no row matches, such as for the placeholder entry, the id is "" and is sent empty.
-            Dim scityid As String = WinSoft.NameId(WinSoft.City, ComboBox1.Text)
-            Dim scitysubid As String = WinSoft.NameId(WinSoft.SubCity, ComboBox2.Text)
-            Dim ecityid As String = WinSoft.NameId(WinSoft.City, ComboBox3.Text)
-            Dim ecitysubid As String = WinSoft.NameId(WinSoft.SubCity, ComboBox4.Text)
-            s = WinSoft.NameId(WinSoft.CarStyle, ComboBox5.Text)
+            Dim ss() As DataRow
+            Dim scityid As String = ""
+            Dim scitysubid As String = ""
+            Dim ecityid As String = ""
+            Dim ecitysubid As String = ""
+            ' Single quotes are doubled so a name containing one still forms a valid
+            ' DataTable.Select filter. If no row matches, such as for the placeholder entry, the
+            ' id stays "" and is sent empty.
+            ss = WinSoft.City.Select("NameStr='" & ComboBox1.Text.Replace("'", "''") & "'")
+            If ss.Length > 0 Then
+                scityid = ss(0).Item("id")
+            End If
+            ss = WinSoft.SubCity.Select("NameStr='" & ComboBox2.Text.Replace("'", "''") & "'")
+            If ss.Length > 0 Then
+                scitysubid = ss(0).Item("id")
+            End If
+            ss = WinSoft.City.Select("NameStr='" & ComboBox3.Text.Replace("'", "''") & "'")
+            If ss.Length > 0 Then
+                ecityid = ss(0).Item("id")
+            End If
+            ss = WinSoft.SubCity.Select("NameStr='" & ComboBox4.Text.Replace("'", "''") & "'")
+            If ss.Length > 0 Then
+                ecitysubid = ss(0).Item("id")
+            End If
+
+
+            ss = WinSoft.CarStyle.Select("NameStr='" & ComboBox5.Text.Replace("'", "''") & "'")
+            If ss.Length > 0 Then
+                s = ss(0).Item("id")
+            End If
             ' Only the two states of RadioButton1 are sent: checked gives 1, otherwise 0.
             If Me.RadioButton1.Checked = True Then
                 c = 1
