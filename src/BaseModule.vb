@@ -70,7 +70,7 @@ Public Module BaseModule
         buffer = System.Text.Encoding.UTF8.GetBytes(str)
         data = alge.ComputeHash(buffer)
         result = Convert.ToBase64String(data)
-        result = Mid(result, 1, (result.Length - 2))
+        result = result.TrimEnd("="c)
         Return result
     End Function
 
@@ -117,6 +117,7 @@ Public Module BaseModule
             Else
                 Result = "0"
             End If
+            myReader.Close()
         Catch ex As Exception
             Call WinSoft.MessgBox(("错误号：" & Err.Number & "错误描述：" & _
                  Err.Description & vbCrLf & sqlstr), "", 0)
@@ -152,6 +153,7 @@ Public Module BaseModule
     ''' <remarks></remarks>
     Public Function ConnectionTrue(ByVal Str As String) As Boolean
         Try
+            If WinSoft.ConnObj.State <> ConnectionState.Closed Then WinSoft.ConnObj.Close()
             WinSoft.ConnObj.ConnectionString = Str
             WinSoft.ConnObj.Open()
             If WinSoft.ConnObj.State = ConnectionState.Open Then
@@ -473,9 +475,9 @@ Public Module BaseModule
                     Case 0
                         outStr = outStr & CStr(RandomIndex(aa, 10)) '从 0~9 获取随机次数
                     Case 1
-                        outStr = outStr & Chr(RandomIndex(aa, 25) + 65)
+                        outStr = outStr & Chr(RandomIndex(aa, 26) + 65)
                     Case 2
-                        outStr = outStr & Chr(RandomIndex(aa, 25) + 97)
+                        outStr = outStr & Chr(RandomIndex(aa, 26) + 97)
                 End Select
             Next
         End Using
@@ -571,7 +573,7 @@ Public Module BaseModule
         Dim fsinfo As System.IO.FileSystemInfo
         Dim mySize As Long = 0
         For Each fsinfo In myDir.GetFileSystemInfos()
-            If fsinfo.Attributes.ToString.ToLower = "directory" Then
+            If (fsinfo.Attributes And FileAttributes.Directory) = FileAttributes.Directory Then
                 mySize += (getDirectorySize(fsinfo.FullName))
             Else
                 Dim myfile As System.IO.FileInfo = New System.IO.FileInfo(fsinfo.FullName)
@@ -675,7 +677,7 @@ Public Module BaseModule
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function ChangeImgUrl(ByVal ImgUrl As String) As String
-        If UCase(Left(ImgUrl, 7)) = "HTTP://" Then
+        If UCase(Left(ImgUrl, 7)) = "HTTP://" Or UCase(Left(ImgUrl, 8)) = "HTTPS://" Then
             Return ImgUrl
         Else
             Return "../" & ImgUrl
@@ -792,7 +794,7 @@ Public Class RCR
             sj = Mid(str, i, 2)
             b = b + Val("&H" & sj)
         Next i
-        sLRC = Hex(b Mod 100)
+        sLRC = Hex((256 - b Mod 256) Mod 256)
         If Len(sLRC) = 1 Then sLRC = "0" & sLRC
         Return sLRC
     End Function

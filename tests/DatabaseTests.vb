@@ -13,6 +13,8 @@ Public Class DatabaseTests
         Assert.Equal(5, BaseModule.SQLTable("SELECT * FROM Fav ORDER BY DType").Rows.Count)
         Dim Page As DataTable = BaseModule.SQLTable("SELECT * FROM Fav ORDER BY DType", 2, 2)
         Assert.Equal(New Object() {"id3", "id4"}, Page.Rows.Cast(Of DataRow).Select(Function(r) r("ID")).ToArray)
+        ' The readers above are closed, so they hold no lock on the shared connection.
+        Assert.Null(AnswerBox(DialogResult.OK, Sub() BaseModule.SQLExecuteNonReader("DROP TABLE Fav")))
     End Sub
 
     <Fact>

@@ -126,6 +126,10 @@ Namespace Global.System.Data.OleDb
             Return Inner.Read()
         End Function
 
+        Public Sub Close()
+            Inner.Close()
+        End Sub
+
         Default Public ReadOnly Property Item(ByVal i As Integer) As Object
             Get
                 Return Inner(i)
