@@ -82,9 +82,10 @@ Public Module WinSoft
             ObjCmd.ExecuteNonQuery()
             ObjCmd.Dispose()
         Catch ex As Exception
+            Call MessgBox("收藏失败!" + ex.Message, "", 0)
+            Exit Sub
         End Try
-        ' This runs even when the insert raised, because that exception is swallowed. Codes 1
-        ' to 7 match UrlJump, and any other code is stored without a menu entry.
+        ' Codes 1 to 7 match UrlJump, and any other code is stored without a menu entry.
         Select Case DType
             Case 1
                 Main.我收藏车源ToolStripMenuItem.DropDownItems.Add(NameStr)
@@ -161,7 +162,7 @@ Public Module WinSoft
             ServerName = temp.ToString
             IniEdit.GetPrivateProfileString("System", "Client", "0", temp, temp.Capacity, AppPath & "Config.ini")
             JSErr = Val(temp.ToString)
-            IniEdit.GetPrivateProfileString("System", "Client", "0", temp, temp.Capacity, AppPath & "Config.ini")
+            IniEdit.GetPrivateProfileString("System", "RightMenu", "0", temp, temp.Capacity, AppPath & "Config.ini")
             RightMenu = Val(temp.ToString)
             IniEdit.GetPrivateProfileString("Server", "IP", "127.0.0.1", temp, temp.Capacity, AppPath & "Config.ini")
             IP = temp.ToString
@@ -341,6 +342,7 @@ Public Module WinSoft
             Dim HostURL, EditorString, HostName, IpAddr, Charset, Sdata As String
             ' The port is always 80, and a port written in the URL is not parsed separately.
             p = 80
+            If InStr(Mid(Url, InStr(Url, "//") + 2), "/") = 0 Then Url = Url & "/"
             HostName = Mid(Url, InStr(Url, "//") + 2)
             HostName = Mid(HostName, 1, InStr(HostName, "/") - 1)
             EditorString = Mid(Url, InStr(Url, HostName) + HostName.Length)
@@ -364,10 +366,10 @@ Public Module WinSoft
             HostURL = HostURL + "Referer: http://www.softhouse.example/" + vbCrLf
             HostURL = HostURL + "Accept-Language: zh-cn" + vbCrLf
             HostURL = HostURL + "UA-CPU: x86" + vbCrLf
-            HostURL = HostURL + "Accept-Encoding: gzip, deflate" + vbCrLf
+            HostURL = HostURL + "Accept-Encoding: identity" + vbCrLf
             HostURL = HostURL + "User-Agent: Mozilla/4.0 (compatible; MSIE 7.0; Windows NT 5.1; .NET CLR 2.0.50727; InfoPath.2; .NET CLR 3.0.04506.648; .NET CLR 3.5.21022)" + vbCrLf
             HostURL = HostURL + "Host: " + HostName + vbCrLf
-            HostURL = HostURL + "Connection: Keep-Alive" + vbCrLf
+            HostURL = HostURL + "Connection: close" + vbCrLf
             HostURL = HostURL + "Cookie:  AJSTAT_ok_pages=1; AJSTAT_ok_times=1" + vbCrLf
             HostURL = HostURL + vbCrLf
             s.Send(System.Text.Encoding.Default.GetBytes(HostURL))
@@ -376,13 +378,15 @@ Public Module WinSoft
             ' VB array bounds are inclusive, so this holds ReceiveBufferSize + 1 bytes, 8001
             ' here.
             Dim bytes(s.ReceiveBufferSize) As Byte
+            ' The decoder keeps a two-byte character split between two Receive calls.
+            Dim Gb As Decoder = System.Text.Encoding.GetEncoding("gb2312").GetDecoder
+            Dim chars(s.ReceiveBufferSize) As Char
             i = s.Receive(bytes)
             While i > 0
-                UrlHtml += System.Text.Encoding.GetEncoding("gb2312").GetString(bytes, 0, i)
+                UrlHtml += New String(chars, 0, Gb.GetChars(bytes, 0, i, chars, 0))
 
                 ' Reading stops at the first "</html>", matched case-sensitively, or when the
-                ' server closes the connection. With Keep-Alive, a page lacking that tag waits
-                ' on Receive.
+                ' server closes the connection, which it does after the answer as asked.
                 If InStr(UrlHtml, "</html>") <= 0 Then
                     i = s.Receive(bytes)
                 Else
@@ -414,6 +418,7 @@ Public Module WinSoft
             Dim HostURL, EditorString, HostName, IpAddr, Charset As String
             p = 80
             Charset = ""
+            If InStr(Mid(Url, InStr(Url, "//") + 2), "/") = 0 Then Url = Url & "/"
             HostName = Mid(Url, InStr(Url, "//") + 2)
             HostName = Mid(HostName, 1, InStr(HostName, "/") - 1)
             EditorString = Mid(Url, InStr(Url, HostName) + HostName.Length)
@@ -436,28 +441,36 @@ Public Module WinSoft
             HostURL = HostURL + "Referer: http://www.softhouse.example/" + vbCrLf
             HostURL = HostURL + "Accept-Language: zh-cn" + vbCrLf
             HostURL = HostURL + "UA-CPU: x86" + vbCrLf
-            HostURL = HostURL + "Accept-Encoding: gzip, deflate" + vbCrLf
+            HostURL = HostURL + "Accept-Encoding: identity" + vbCrLf
             HostURL = HostURL + "User-Agent: Mozilla/4.0 (compatible; MSIE 7.0; Windows NT 5.1; .NET CLR 2.0.50727; InfoPath.2; .NET CLR 3.0.04506.648; .NET CLR 3.5.21022)" + vbCrLf
             HostURL = HostURL + "Host: " + HostName + vbCrLf
-            HostURL = HostURL + "Connection: Keep-Alive" + vbCrLf
+            HostURL = HostURL + "Connection: close" + vbCrLf
             HostURL = HostURL + "Cookie:  AJSTAT_ok_pages=1; AJSTAT_ok_times=1" + vbCrLf
             HostURL = HostURL + vbCrLf
             s.Send(System.Text.Encoding.Default.GetBytes(HostURL))
             ReDim ByteArray(s.ReceiveBufferSize)
-            ' A single Receive is made, so at most the first 65536 bytes arrive and the rest
-            ' of a longer response is not read.
+            ' Reads until the server closes the connection, which it does after the answer.
+            Dim Received As New MemoryStream
             i = s.Receive(ByteArray)
+            While i > 0
+                Received.Write(ByteArray, 0, i)
+                i = s.Receive(ByteArray)
+            End While
             s.Close()
-            ' This first decode only serves to find the charset.
+            ByteArray = Received.ToArray
+            i = ByteArray.Length
+            ' This first decode serves to find the charset.
             UrlHtml = System.Text.Encoding.Default.GetString(ByteArray, 0, i)
             If UrlHtml <> Nothing Then
                 ' The charset name runs from the first "charset=" to the next CR, so
                 ' "Content-Type: text/html; charset=gb2312" gives "gb2312", and the bytes are
                 ' decoded again with it. Without a CR after it, Mid raises and the error text
-                ' is returned.
-                UrlHtml = Mid(UrlHtml, InStr(UrlHtml, "charset=") + 8)
-                Charset = Mid(UrlHtml, 1, InStr(UrlHtml, vbCr) - 1)
-                UrlHtml = System.Text.Encoding.GetEncoding(Charset).GetString(ByteArray, 0, i)
+                ' is returned. Without a charset, the first decode stands.
+                If InStr(UrlHtml, "charset=") > 0 Then
+                    UrlHtml = Mid(UrlHtml, InStr(UrlHtml, "charset=") + 8)
+                    Charset = Mid(UrlHtml, 1, InStr(UrlHtml, vbCr) - 1)
+                    UrlHtml = System.Text.Encoding.GetEncoding(Charset).GetString(ByteArray, 0, i)
+                End If
                 UrlHtml = Mid(UrlHtml, InStr(UrlHtml, vbCrLf & vbCrLf) + 4)
                 Return UrlHtml
             Else

@@ -20,7 +20,11 @@ Public Class DeviceTests
         Assert.False(String.IsNullOrEmpty(Shown))
     End Sub
 
-    ''' <summary>Answers one HTTP request on this machine's port 80 with Head and Body; gives the request line.</summary>
+    ''' <summary>
+    ''' Answers one HTTP request on this machine's port 80 with Head and Body as a web server does: the
+    ''' body gzipped when the request accepts gzip and sent in a second segment, and the connection kept
+    ''' until the client closes it unless the request asks to close it. Gives the request line.
+    ''' </summary>
     Private Shared Function ServeOnce(ByVal Head As String, ByVal Body() As Byte) As Threading.Tasks.Task(Of String)
         Dim Listener As New TcpListener(IPAddress.Loopback, 80)
         Listener.Start()
@@ -30,11 +34,29 @@ Public Class DeviceTests
                                                 Dim Stream As NetworkStream = Client.GetStream()
                                                 Dim Reader As New StreamReader(Stream, System.Text.Encoding.ASCII)
                                                 Dim RequestLine As String = Reader.ReadLine()
-                                                Do While Reader.ReadLine() <> ""
-                                                Loop
-                                                ' One write: GetUrlReturn reads the answer with a single Receive.
-                                                Dim Answer() As Byte = System.Text.Encoding.ASCII.GetBytes(Head & vbCrLf & vbCrLf).Concat(Body).ToArray
-                                                Stream.Write(Answer, 0, Answer.Length)
+                                                Dim Headers As New List(Of String)
+                                                Do
+                                                    Headers.Add(Reader.ReadLine().ToLower)
+                                                Loop Until Headers.Last = ""
+                                                If Headers.Any(Function(h) h.StartsWith("accept-encoding:") AndAlso h.Contains("gzip")) Then
+                                                    Dim Zipped As New MemoryStream
+                                                    Using Gz As New Compression.GZipStream(Zipped, Compression.CompressionMode.Compress)
+                                                        Gz.Write(Body, 0, Body.Length)
+                                                    End Using
+                                                    Body = Zipped.ToArray
+                                                    Head &= vbCrLf & "Content-Encoding: gzip"
+                                                End If
+                                                Dim HeadBytes() As Byte = System.Text.Encoding.ASCII.GetBytes(Head & vbCrLf & vbCrLf)
+                                                Stream.Write(HeadBytes, 0, HeadBytes.Length)
+                                                Thread.Sleep(200)
+                                                Stream.Write(Body, 0, Body.Length)
+                                                If Not Headers.Contains("connection: close") Then
+                                                    Client.ReceiveTimeout = 20000
+                                                    Try
+                                                        Stream.Read(New Byte(0) {}, 0, 1)
+                                                    Catch ex As IOException
+                                                    End Try
+                                                End If
                                                 Return RequestLine
                                             End Using
                                         End Function)
@@ -46,6 +68,12 @@ Public Class DeviceTests
         Dim Request = ServeOnce("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: text/html", System.Text.Encoding.GetEncoding("gb2312").GetBytes(Page))
         Assert.Equal(Page, WinSoft.GetUrlHtml("http://localhost/Chinese/Index.aspx?id=1"))
         Assert.Equal("GET /Chinese/Index.aspx?id=1 HTTP/1.1", Request.Result)
+        ' A page whose closing tag is in capitals ends when the server closes the connection.
+        Page = "<HTML><BODY>车源信息</BODY></HTML>"
+        ServeOnce("HTTP/1.1 200 OK", System.Text.Encoding.GetEncoding("gb2312").GetBytes(Page))
+        Dim Fetch = Threading.Tasks.Task.Run(Function() WinSoft.GetUrlHtml("http://localhost/Chinese/Car.aspx"))
+        Assert.True(Fetch.Wait(10000))
+        Assert.Equal(Page, Fetch.Result)
     End Sub
 
     <Fact>
@@ -53,6 +81,9 @@ Public Class DeviceTests
         Dim Request = ServeOnce("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: text/plain; charset=utf-8", System.Text.Encoding.UTF8.GetBytes("车源 42"))
         Assert.Equal("车源 42", WinSoft.GetUrlReturn("http://localhost/Soft/Ver.aspx"))
         Assert.Equal("GET /Soft/Ver.aspx HTTP/1.1", Request.Result)
+        ' Without a charset the answer is read as it is.
+        ServeOnce("HTTP/1.1 200 OK" & vbCrLf & "Content-Type: text/plain", System.Text.Encoding.ASCII.GetBytes("Ver 42"))
+        Assert.Equal("Ver 42", WinSoft.GetUrlReturn("http://localhost/Soft/Ver.aspx"))
     End Sub
 
     <Fact>

@@ -15,6 +15,11 @@ Public Class FavTests
         Dim Items As ToolStripItemCollection = LORNETOR.My.MyProject.Forms.Main.我收藏的物流公司ToolStripMenuItem.DropDownItems
         Assert.Equal(Before + 1, Items.Count)
         Assert.Equal("顺达物流", Items(Items.Count - 1).Text)
+        ' A favourite that can't be stored is told and gets no menu entry.
+        BaseModule.SQLExecuteNonReader("DROP TABLE Fav")
+        Dim Shown As List(Of String) = Answering(New Object() {DialogResult.Yes, DialogResult.OK}, Sub() WinSoft.AddFav("e5f6a7b8", "通达物流", 7))
+        Assert.StartsWith("收藏失败!", Shown(1))
+        Assert.Equal(Before + 1, Items.Count)
     End Sub
 
     <Fact>
