@@ -202,11 +202,11 @@ Public Module BaseModule
     ''' <summary>
     ''' 添加十百千万
     ''' </summary>
-    ''' <param name="aaa"></param>
+    ''' <param name="place"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Private Function chang(ByVal aaa As Integer) As String
-        Select Case aaa
+    Private Function chang(ByVal place As Integer) As String
+        Select Case place
             Case 1
                 Return ""
             Case 2
@@ -238,13 +238,12 @@ Public Module BaseModule
     ''' <param name="numstr"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function Daxei(ByVal numstr As String) As String
-        Dim aitembit, lenght, alen As Integer
-        Dim mylen, mychang As Long
+    Public Function Daxie(ByVal numstr As String) As String
+        Dim aitembit, length, alen As Integer
+        Dim mylen As Long
         Dim numAsstr, myjiao, mystr As String
         Dim ff As Integer
         mystr = Nothing
-        mychang = Nothing
         numAsstr = numstr
         alen = InStr(numAsstr, ".")
         If alen = 0 Then
@@ -264,26 +263,26 @@ Public Module BaseModule
             End If
             numAsstr = Microsoft.VisualBasic.Left(numstr, alen - 1)
         End If
-        lenght = Len(numAsstr)
+        length = Len(numAsstr)
         For aitembit = 1 To numAsstr.Length
             mylen = Left(numAsstr, aitembit)
             ff = Right(CStr(mylen), 1)
             If (ff = 0) Then
-                If (lenght = 5) Then
+                If (length = 5) Then
                     If (Microsoft.VisualBasic.Right(mystr, 1) <> "万") Then
                         mystr = mystr & "万"
                     End If
                 Else
-                    If (Microsoft.VisualBasic.Right(mystr, 1) <> "零" And (Microsoft.VisualBasic.Right(numAsstr, lenght) > 0)) Then
+                    If (Microsoft.VisualBasic.Right(mystr, 1) <> "零" And (Microsoft.VisualBasic.Right(numAsstr, length) > 0)) Then
                         mystr = mystr & "零"
                     End If
                 End If
             Else
-                mystr = mystr & setdata(ff) & chang(lenght)
+                mystr = mystr & setdata(ff) & chang(length)
             End If
-            lenght = lenght - 1
+            length = length - 1
         Next
-        Daxei = mystr & "元" & myjiao
+        Daxie = mystr & "元" & myjiao
         GC.Collect()
     End Function
 
@@ -332,7 +331,7 @@ Public Module BaseModule
             birth_month = Convert.ToInt32(birth.Substring(10, 2))
             birth_Day = Convert.ToInt32(birth.Substring(12, 2))
             '日期
-            DateText = [birth_year].ToString & "-" & [birth_month].ToString & "-" & [birth_Day].ToString
+            DateText = birth_year.ToString & "-" & birth_month.ToString & "-" & birth_Day.ToString
 
 
             If IsDate(DateText) Then
@@ -423,8 +422,7 @@ Public Module BaseModule
     ''' <returns></returns>
     ''' <remarks></remarks>
     Public Function HtmlToStr(ByVal Str As String) As String
-        Str = Regex.Replace(Str, "<[^>]*>", "").ToString
-        Str = Str.Replace("&nbsp;", "")
+        Str = Regex.Replace(Str, "<[^>]*>", "")
         Str = Str.Replace("&nbsp;", "")
         Return Str
     End Function
@@ -469,15 +467,15 @@ Public Module BaseModule
     Public Function AttachCode(Optional ByVal StrLen As Integer = 5) As String
         Dim outStr As String = ""
         Dim k As Integer = 0
-        Using aa As New System.Security.Cryptography.RNGCryptoServiceProvider()
+        Using rng As New System.Security.Cryptography.RNGCryptoServiceProvider()
             For k = 1 To StrLen
-                Select Case RandomIndex(aa, 3)
+                Select Case RandomIndex(rng, 3)
                     Case 0
-                        outStr = outStr & CStr(RandomIndex(aa, 10)) '从 0~9 获取随机次数
+                        outStr = outStr & CStr(RandomIndex(rng, 10)) '从 0~9 获取随机次数
                     Case 1
-                        outStr = outStr & Chr(RandomIndex(aa, 26) + 65)
+                        outStr = outStr & Chr(RandomIndex(rng, 26) + 65)
                     Case 2
-                        outStr = outStr & Chr(RandomIndex(aa, 26) + 97)
+                        outStr = outStr & Chr(RandomIndex(rng, 26) + 97)
                 End Select
             Next
         End Using
@@ -750,11 +748,7 @@ Public Class RCR
                 End If
             Next j
         Next i
-        Dim bytes() As Byte = New Byte(1) {}
-        bytes(0) = bthicrc
-        bytes(1) = btlocrc
-        Dim rt As String = bytes(0).ToString("X2") & bytes(1).ToString("X2")
-        calcrc16fast = rt
+        calcrc16fast = bthicrc.ToString("X2") & btlocrc.ToString("X2")
     End Function
 
     ' XOR验证 
@@ -762,7 +756,6 @@ Public Class RCR
         Dim STRBO As String = ""
         Dim a0 As Integer
         Dim strLength As Integer
-        Dim DD As String
         strLength = Len(STRI)
         a0 = 0
         For C = 1 To strLength
@@ -771,9 +764,7 @@ Public Class RCR
         STRBO = Hex(a0)
 
         If Len(STRBO) = 1 Then
-            DD = "0" & STRBO
-
-            Return DD
+            Return "0" & STRBO
         Else
             Return STRBO
 
