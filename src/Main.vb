@@ -60,7 +60,7 @@ Partial Public Class Main
             Exit Sub
         End If
         WinSoft.UserName = NameStr
-        WinSoft.UserPasswrd = Password
+        WinSoft.UserPassword = Password
         WinSoft.RndUserID = ID
         WinSoft.RndPassword = BaseModule.Md5(Password)
         CurrentNameStr.Text = ws.Get_MemberNameStr(WinSoft.RndUserID, WinSoft.RndPassword)
@@ -133,7 +133,7 @@ Partial Public Class Main
 
     Private Sub 注销用户ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 注销用户ToolStripMenuItem.Click
         WinSoft.UserName = ""
-        WinSoft.UserPasswrd = ""
+        WinSoft.UserPassword = ""
         WinSoft.RndUserID = ""
         WinSoft.RndPassword = ""
         CurrentNameStr.Text = ""

@@ -36,7 +36,7 @@ Public Module WinSoft
     Public SoundFile As Integer = 0
     Public ScreenPosition As Integer = 0
     Public UserName As String = ""
-    Public UserPasswrd As String = ""
+    Public UserPassword As String = ""
     Public RndUserID As String = ""
     Public RndPassword As String = ""
     Public IPStr As String = ""
@@ -260,21 +260,21 @@ Public Module WinSoft
         SubCityBox.SelectedIndex = 0
     End Sub
 
-    Public Sub COMMPrint(ByVal ProtNum As String, ByVal PrintStrmie As Object, Optional ByVal BaudRate As Integer = 9600)
+    Public Sub COMMPrint(ByVal PortNum As String, ByVal PrintStr As Object, Optional ByVal BaudRate As Integer = 9600)
         Try
             ' Lets pending UI messages run before the port call, which can block the thread.
             Application.DoEvents()
             Dim sp As SerialPort
             ' Names starting with "COM" in any case go to SerialPort. Anything else, such as
             ' "LPT1", is opened as a file through FileSystemObject and overwritten.
-            If Mid(UCase(ProtNum.ToString), 1, 3) = "COM" Then
-                sp = New SerialPort(ProtNum, BaudRate)
+            If Mid(UCase(PortNum.ToString), 1, 3) = "COM" Then
+                sp = New SerialPort(PortNum, BaudRate)
                 ' Encoding.Default is the system ANSI code page, so non-ASCII text goes out in
                 ' that code page.
                 sp.Encoding = System.Text.Encoding.Default
                 sp.Open()
                 If sp.IsOpen Then
-                    sp.Write(PrintStrmie.ToString)
+                    sp.Write(PrintStr.ToString)
                 End If
                 sp.Close()
                 Exit Sub
@@ -283,14 +283,14 @@ Public Module WinSoft
             Dim outfile As Object '接收 LPT 或 COM 想定变量
             Dim re As Object '一个文件系统对象
             re = CreateObject("Scripting.FileSystemObject") '创建文件系统的对象。
-            outfile = re.CreateTextFile(ProtNum, True) '打开文件以接收 LPT 或 COM 想定
-            outfile.Write(PrintStrmie) '写入字串
+            outfile = re.CreateTextFile(PortNum, True) '打开文件以接收 LPT 或 COM 想定
+            outfile.Write(PrintStr) '写入字串
             outfile.close() '关闭这个接口
             outfile = Nothing '释放这个变量
             re = Nothing '释放变量
         Catch
             ' Err.Description carries the message of whatever raised inside the Try, including
-            ' a port that cannot be opened or a Nothing ProtNum.
+            ' a port that cannot be opened or a Nothing PortNum.
             MessageBox.Show(Err.Description, "打印错误!")
         End Try
     End Sub

@@ -30,7 +30,7 @@ Public Class MainTests
                 ' Signing out clears the member; an empty name goes on unsigned.
                 Shown = Answering(New Object() {""}, Sub() Form.注销用户ToolStripMenuItem.PerformClick())
                 Assert.Equal(New String() {"请输入用户名"}, Shown.ToArray)
-                Assert.Equal("", WinSoft.UserName & WinSoft.UserPasswrd & WinSoft.RndUserID & WinSoft.RndPassword)
+                Assert.Equal("", WinSoft.UserName & WinSoft.UserPassword & WinSoft.RndUserID & WinSoft.RndPassword)
                 Assert.Equal("", Form.CurrentNameStr.Text & Form.CurrentPotence.Text)
             End Using
         End Using
