@@ -303,17 +303,13 @@ Public Class AryC
     Public Function OCT_to_HEX(ByVal Oct As String) As String
         ' Octal goes through binary, so the leading-zero and empty-result rules of both helpers
         ' apply.
-        Dim Bin As String = OCT_to_BIN(Oct)
-        Dim Hex As String = BIN_to_HEX(Bin)
-        OCT_to_HEX = Hex
+        OCT_to_HEX = BIN_to_HEX(OCT_to_BIN(Oct))
     End Function
     '十六进制转八进制
     Public Function HEX_to_OCT(ByVal Hex As String) As String
         Hex = UCase(Hex)
         ' The conversion goes through binary. HEX_to_BIN drops any character that is not a hex
         ' digit.
-        Dim Bin As String = HEX_to_BIN(Hex)
-        Dim Oct As String = BIN_to_OCT(Bin)
-        HEX_to_OCT = Oct
+        HEX_to_OCT = BIN_to_OCT(HEX_to_BIN(Hex))
     End Function
 End Class
