@@ -11,12 +11,11 @@ Partial Public Class CarAdd
             ' WinSoft.Url must end with a path separator, because the relative path is appended
             ' directly.
             ws.Url = WinSoft.Url & "Soft/WebService.asmx"
-            Dim s As String = ""
-            Dim c As Integer
+            Dim styleid As String = ""
+            Dim state As Integer
             ' The route text joins origin city and sub-city, "到", then destination city and
             ' sub-city, for example "A" & "B" & "到" & "C" & "D".
-            Dim t2 As String = ComboBox1.Text & ComboBox2.Text & "到" & ComboBox3.Text & ComboBox4.Text
-            Dim u As String = WinSoft.RndUserID
+            Dim route As String = ComboBox1.Text & ComboBox2.Text & "到" & ComboBox3.Text & ComboBox4.Text
             ' The 0-based index becomes a 1-based code, stored as a string through implicit
             ' conversion. Index 2 is sent as "3".
             Dim carbq As String = ComboBox6.SelectedIndex + 1
@@ -48,17 +47,17 @@ Partial Public Class CarAdd
 
             ss = WinSoft.CarStyle.Select("NameStr='" & ComboBox5.Text.Replace("'", "''") & "'")
             If ss.Length > 0 Then
-                s = ss(0).Item("id")
+                styleid = ss(0).Item("id")
             End If
             ' Only the two states of RadioButton1 are sent: checked gives 1, otherwise 0.
             If Me.RadioButton1.Checked = True Then
-                c = 1
+                state = 1
             Else
-                c = 0
+                state = 0
             End If
             ' Arguments are positional and must keep the web method's parameter order. A new GUID
             ' is made on every click, so each press sends a separate listing.
-            ws.CarAdd(BaseModule.NewGUID(), "Add", Me.TextBox3.Text, "", t2, c, s, Me.TextBox2.Text, u, Me.TextBox4.Text, Me.TextBox8.Text, Me.TextBox9.Text, Me.TextBox7.Text, Me.TextBox6.Text, Me.TextBox5.Text, carbq, scityid, scitysubid, ecityid, ecitysubid, "", Me.TextBox1.Text)
+            ws.CarAdd(BaseModule.NewGUID(), "Add", Me.TextBox3.Text, "", route, state, styleid, Me.TextBox2.Text, WinSoft.RndUserID, Me.TextBox4.Text, Me.TextBox8.Text, Me.TextBox9.Text, Me.TextBox7.Text, Me.TextBox6.Text, Me.TextBox5.Text, carbq, scityid, scitysubid, ecityid, ecitysubid, "", Me.TextBox1.Text)
             MessageBox.Show("发布成功")
             Me.Close()
         Catch ex As Exception
